@@ -11,7 +11,7 @@ Class Form1
         Dim crc As New crc_check()
         crc.clr()
         Dim calculationOutcome As Integer
-        calculationOutcome = crc.get_crc(StrToByteArray(sentence), 0, sentence.Length)
+        calculationOutcome = crc.get_crc(StrToByteArray(sentence), 0, Encoding.UTF8.GetByteCount(sentence))
 
         Dim checksumString As String
         checksumString = calculationOutcome.ToString("X").ToLower()
@@ -28,7 +28,7 @@ Class Form1
 
         asciilbl.Text = sentence
 
-        Dim sentencebytes() As Byte = System.Text.Encoding.ASCII.GetBytes(sentence)
+        Dim sentencebytes() As Byte = System.Text.Encoding.UTF8.GetBytes(sentence)
         hexlbl.Text = BytesToHexString(sentencebytes)
 
     End Sub
