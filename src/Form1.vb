@@ -28,7 +28,7 @@ Class Form1
 
         asciilbl.Text = sentence
 
-        Dim sentencebytes() As Byte = System.Text.Encoding.UTF8.GetBytes(sentence)
+        Dim sentencebytes() As Byte = StrToByteArray(sentence)
         hexlbl.Text = BytesToHexString(sentencebytes)
 
     End Sub
