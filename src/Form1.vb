@@ -11,7 +11,8 @@ Class Form1
         Dim crc As New crc_check()
         crc.clr()
         Dim calculationOutcome As Integer
-        calculationOutcome = crc.get_crc(StrToByteArray(sentence), 0, Encoding.UTF8.GetByteCount(sentence))
+        Dim fieldBytes() As Byte = StrToByteArray(sentence)
+        calculationOutcome = crc.get_crc(fieldBytes, 0, fieldBytes.Length)
 
         Dim checksumString As String
         checksumString = calculationOutcome.ToString("X").ToLower()
